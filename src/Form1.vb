@@ -49,7 +49,7 @@ Partial Public Class Form1
     Friend WithEvents お薬事典フォルダの作成ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Button20 As System.Windows.Forms.Button
 
-    Private Sub RadioButton7_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub RadioButton7_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton7.CheckedChanged
         ' Old results and detail fields are cleared so nothing from the previous mode stays on
         ' screen.
         ListBox4.Items.Clear()
@@ -71,7 +71,7 @@ Partial Public Class Form1
             Button5_Click(RadioButton7, e)
         End If
     End Sub
-    Private Sub RadioButton1_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub RadioButton1_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton1.CheckedChanged
         ListBox1.Items.Clear()
         TextBox2.Text = ""
         TextBox3.Text = ""
@@ -84,7 +84,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub RadioButton5_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub RadioButton5_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton5.CheckedChanged
         ListBox4.Items.Clear()
         TextBox8.Text = ""
         TextBox9.Text = ""
@@ -96,13 +96,13 @@ Partial Public Class Form1
             Button5_Click(RadioButton5, e)
         End If
     End Sub
-    Private Sub Button15_Click(sender As Object, e As EventArgs)
+    Private Sub Button15_Click(sender As Object, e As EventArgs) Handles Button15.Click
         Form3.ShowDialog()
     End Sub
-    Private Sub ヘルプToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ヘルプToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ヘルプToolStripMenuItem.Click
         Form4.ShowDialog()
     End Sub
-    Private Sub お薬事典フォルダの作成ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub お薬事典フォルダの作成ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles お薬事典フォルダの作成ToolStripMenuItem.Click
         If MessageBox.Show(TextBox0.Text + "内に、お薬事典2024のフォルダを作成してよろしいですか？", "お薬事典2024フォルダの作製", MessageBoxButtons.OKCancel) = DialogResult.OK Then
             ' CreateDirectory does nothing if the folder already exists.
             My.Computer.FileSystem.CreateDirectory(TextBox0.Text & "\" + "OkusuriZiten")
@@ -118,14 +118,14 @@ Partial Public Class Form1
             お薬事典フォルダの作成ToolStripMenuItem.Visible = False
         End If
     End Sub
-    Private Sub Button19_Click(sender As Object, e As EventArgs)
+    Private Sub Button19_Click(sender As Object, e As EventArgs) Handles Button19.Click
         ' Sorting once and then switching Sorted off leaves the items in order but lets the up and
         ' down buttons Insert at a chosen index. With Sorted left on, the list would re-sort
         ' itself.
         ListBox5.Sorted = True
         ListBox5.Sorted = False
     End Sub
-    Private Sub Button17_Click(sender As Object, e As EventArgs)
+    Private Sub Button17_Click(sender As Object, e As EventArgs) Handles Button17.Click
         If ListBox5.SelectedIndex <> -1 Then
             ' The first item cannot move up, so nothing happens.
             If ListBox5.SelectedIndex = 0 Then
@@ -140,7 +140,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub Button18_Click(sender As Object, e As EventArgs)
+    Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
         If ListBox5.SelectedIndex <> -1 Then
             ' The last item cannot move down, so nothing happens.
             If ListBox5.SelectedIndex = ListBox5.Items.Count - 1 Then
@@ -153,7 +153,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub Button20_Click(sender As Object, e As EventArgs)
+    Private Sub Button20_Click(sender As Object, e As EventArgs) Handles Button20.Click
         Dim k As Integer
         For k = 0 To ListBox1.Items.Count - 1
 
@@ -176,6 +176,56 @@ Partial Public Class Form1
 
         Next k
 
+    End Sub
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        TextBox0.Text = My.Computer.FileSystem.SpecialDirectories.MyDocuments
+    End Sub
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        SearchRecords(TextBox1.Text, RadioButton1.Checked, True, ListBox1)
+    End Sub
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        SearchRecords(TextBox7.Text, RadioButton5.Checked, RadioButton7.Checked, ListBox4)
+    End Sub
+    Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
+        If ListBox1.SelectedIndex <> -1 Then
+            ' A name with no record leaves TextBox100 empty, which Button20_Click reports.
+            TextBox100.Text = My.Resources.ResourceManager.GetString("_" & ListBox1.SelectedItem)
+            ShowRecord(TextBox100.Text, TextBox2, TextBox3, TextBox4, TextBox5, RichTextBox1, RichTextBox2)
+        End If
+    End Sub
+    Private Sub ListBox4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox4.SelectedIndexChanged
+        If ListBox4.SelectedIndex <> -1 Then
+            ShowRecord(My.Resources.ResourceManager.GetString(If(RadioButton7.Checked, "_", "") & ListBox4.SelectedItem), TextBox8, TextBox9, TextBox10, TextBox11, RichTextBox3, RichTextBox4)
+        End If
+    End Sub
+    Private Sub Button16_Click(sender As Object, e As EventArgs) Handles Button16.Click
+        If ListBox4.SelectedIndex <> -1 Then
+            ListBox5.Items.Add(ListBox4.SelectedItem)
+        End If
+    End Sub
+    ' Each string resource is one drug's record. A key that begins with "_" is a prescription
+    ' drug, and the name shown is the key without it. An empty search text lists nothing.
+    Private Sub SearchRecords(text As String, prefixMatch As Boolean, prescription As Boolean, list As ListBox)
+        list.Items.Clear()
+        If text = "" Then Exit Sub
+        Dim names As New List(Of String)
+        For Each entry As DictionaryEntry In My.Resources.ResourceManager.GetResourceSet(Globalization.CultureInfo.CurrentUICulture, True, True)
+            Dim key As String = entry.Key
+            If TypeOf entry.Value Is String AndAlso key.StartsWith("_") = prescription Then
+                Dim name As String = If(prescription, key.Substring(1), key)
+                If If(prefixMatch, name.StartsWith(text, StringComparison.Ordinal), name.Contains(text)) Then names.Add(name)
+            End If
+        Next
+        list.Items.AddRange(names.ToArray())
+    End Sub
+    ' The record's lines fill the fields in order, and the last field takes all the lines left.
+    Private Sub ShowRecord(record As String, ParamArray fields() As TextBoxBase)
+        Dim lines() As String = If(record, "").Split(New String() {vbCrLf, vbLf}, StringSplitOptions.None)
+        Dim last As Integer = fields.Length - 1
+        For i As Integer = 0 To last - 1
+            fields(i).Text = If(i < lines.Length, lines(i), "")
+        Next
+        fields(last).Text = If(lines.Length > last, String.Join(vbLf, lines, last, lines.Length - last), "")
     End Sub
 
     'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
