@@ -163,7 +163,6 @@ Partial Class Form1
         'ListBox1
         '
         Me.ListBox1.FormattingEnabled = True
-        Me.ListBox1.ItemHeight = 12
         Me.ListBox1.Location = New System.Drawing.Point(12, 142)
         Me.ListBox1.Name = "ListBox1"
         Me.ListBox1.Size = New System.Drawing.Size(281, 388)
@@ -315,7 +314,6 @@ Partial Class Form1
         'ListBox4
         '
         Me.ListBox4.FormattingEnabled = True
-        Me.ListBox4.ItemHeight = 12
         Me.ListBox4.Location = New System.Drawing.Point(512, 142)
         Me.ListBox4.Name = "ListBox4"
         Me.ListBox4.Size = New System.Drawing.Size(200, 232)
@@ -378,7 +376,6 @@ Partial Class Form1
         'ListBox5
         '
         Me.ListBox5.FormattingEnabled = True
-        Me.ListBox5.ItemHeight = 12
         Me.ListBox5.Location = New System.Drawing.Point(512, 430)
         Me.ListBox5.Name = "ListBox5"
         Me.ListBox5.Size = New System.Drawing.Size(200, 136)
