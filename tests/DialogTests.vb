@@ -1,15 +1,5 @@
 Public Class DialogTests
-    Implements IDisposable
-
-    Private ReadOnly form As New Form1()
-
-    Sub New()
-        form.Show()
-    End Sub
-
-    Sub Dispose() Implements IDisposable.Dispose
-        form.Dispose()
-    End Sub
+    Inherits ShownForm1
 
     <Fact>
     Sub Button15OpensTheVersionDialogThatOkCloses()

@@ -1,17 +1,7 @@
 Imports System.IO
 
 Public Class Form1Tests
-    Implements IDisposable
-
-    Private ReadOnly form As New Form1()
-
-    Sub New()
-        form.Show()
-    End Sub
-
-    Sub Dispose() Implements IDisposable.Dispose
-        form.Dispose()
-    End Sub
+    Inherits ShownForm1
 
     Private Shared Function Names(list As ListBox) As String()
         Return list.Items.Cast(Of String)().ToArray()
@@ -46,14 +36,17 @@ Public Class Form1Tests
     Sub Button12ShowsTheSelectedRecordAndNothingWithoutSelection()
         form.TextBox1.Text = "アザニン"
         form.Button1.PerformClick()
-        form.Button12.PerformClick()
-        Assert.Equal("", form.TextBox100.Text)
-
         form.ListBox1.SelectedIndex = 0
         form.Button12.PerformClick()
         Assert.Equal(Record("_アザニン"), form.TextBox100.Text)
         Assert.Equal(Record("_アザニン"), form.TextBox2.Text)
         Assert.Equal("", form.RichTextBox2.Text)
+
+        form.ListBox1.SelectedIndex = -1
+        form.TextBox2.Text = ""
+        form.Button12.PerformClick()
+        Assert.Equal(Record("_アザニン"), form.TextBox100.Text)
+        Assert.Equal("", form.TextBox2.Text)
     End Sub
 
     <Fact>
