@@ -19,6 +19,7 @@ Public Class DialogTests
     Sub HelpPagesTurnBetweenOneAndFiveAndZoom()
         Dim titles As New List(Of String)
         Dim zoomed, fitted As PictureBoxSizeMode
+        Dim shot As Bitmap = Nothing
         Answering(Sub(f)
                       Dim help As Form4 = f
                       titles.Add(help.Text)
@@ -34,6 +35,10 @@ Public Class DialogTests
                       titles.Add(help.Text)
                       help.Button3.PerformClick()
                       zoomed = help.PictureBox1.SizeMode
+                      help.Refresh()
+                      Application.DoEvents()
+                      shot = New Bitmap(help.Panel1.Width, help.Panel1.Height)
+                      Graphics.FromImage(shot).CopyFromScreen(help.Panel1.PointToScreen(Point.Empty), Point.Empty, shot.Size)
                       help.Button4.PerformClick()
                       fitted = help.PictureBox1.SizeMode
                       help.Close()
@@ -41,5 +46,6 @@ Public Class DialogTests
         Assert.Equal({"ヘルプ 1/5", "ヘルプ 2/5", "ヘルプ 5/5", "ヘルプ 1/5"}, titles)
         Assert.Equal(PictureBoxSizeMode.AutoSize, zoomed)
         Assert.Equal(PictureBoxSizeMode.Zoom, fitted)
+        Assert.Equal(Color.White.ToArgb(), shot.GetPixel(300, 300).ToArgb())
     End Sub
 End Class
