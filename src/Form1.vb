@@ -110,9 +110,9 @@ Partial Public Class Form1
             ' This builds one comma-separated header line from the sixteen labels in order, with
             ' no trailing newline.
             Dim buf As String = Label101.Text + "," + Label102.Text + "," + Label103.Text + "," + Label104.Text + "," + Label105.Text + "," + Label106.Text + "," + Label107.Text + "," + Label108.Text + "," + Label109.Text + "," + Label110.Text + "," + Label111.Text + "," + Label112.Text + "," + Label113.Text + "," + Label114.Text + "," + Label115.Text + "," + Label116.Text
-            ' Append is True, so if List already exists the header is added after its current text
-            ' with no line break in between.
-            My.Computer.FileSystem.WriteAllText(TextBox0.Text & "\" + "OkusuriZiten\List", buf, True)
+            ' The header is only written when List does not exist yet, so a list made in an
+            ' earlier session keeps its text.
+            If Not My.Computer.FileSystem.FileExists(TextBox0.Text & "\" + "OkusuriZiten\List") Then My.Computer.FileSystem.WriteAllText(TextBox0.Text & "\" + "OkusuriZiten\List", buf, True)
             患者管理モードToolStripMenuItem.Enabled = True
             薬剤設定ToolStripMenuItem.Enabled = True
             お薬事典フォルダの作成ToolStripMenuItem.Visible = False

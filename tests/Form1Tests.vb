@@ -94,6 +94,13 @@ Public Class Form1Tests
             Assert.True(form.患者管理モードToolStripMenuItem.Enabled)
             Assert.True(form.薬剤設定ToolStripMenuItem.Enabled)
             Assert.False(form.お薬事典フォルダの作成ToolStripMenuItem.Visible)
+
+            ' A later session runs it again over a List that holds more than the header.
+            Dim list As String = File.ReadAllText(Path.Combine(root, "OkusuriZiten", "List")) & vbCrLf & "record"
+            File.WriteAllText(Path.Combine(root, "OkusuriZiten", "List"), list)
+            form.お薬事典フォルダの作成ToolStripMenuItem.Visible = True
+            Answering(Sub(f) f.DialogResult = DialogResult.OK, Sub() form.お薬事典フォルダの作成ToolStripMenuItem.PerformClick())
+            Assert.Equal(list, File.ReadAllText(Path.Combine(root, "OkusuriZiten", "List")))
         Finally
             Directory.Delete(root, True)
         End Try
